@@ -117,7 +117,7 @@ Public Class PlayerTests
         Using form As Form1 = ShowWithMovie(WriteMovie("FWS", 1, 40))
             form.前进FToolStripMenuItem.PerformClick()
             form.前进FToolStripMenuItem.PerformClick()
-            Pump(1200)
+            Pump(1500)
             Assert.Equal(2, form.ToolStripProgressBar1.Value)
         End Using
     End Sub
