@@ -43,7 +43,7 @@ Friend Module Helpers
                    End Sub)
     End Sub
 
-    ' Shows Form1 as Module1 does, then opens the movie through 文件 > 打开.
+    ' Shows Form1 (its Load runs as at start), then opens the movie through 文件 > 打开.
     Friend Function ShowWithMovie(path As String) As Form1
         Dim form As New Form1()
         form.Show()
