@@ -2,6 +2,7 @@ Imports Microsoft.Win32
 
 ' Jobs 1 and 4: Module1.main registers .swf, shows Form1, and 退出 ends it.
 Public Class StartTests
+    Private Declare Function seteuid Lib "libc" (uid As Integer) As Integer
 
     <Fact>
     Public Sub MainRegistersSwfFilesAndShowsForm1()
@@ -21,6 +22,25 @@ Public Class StartTests
         Assert.Equal("name", Registry.GetValue("HKEY_CLASSES_ROOT\swffile\shell", "", Nothing))
         Assert.Equal("小米Flash播放器", Registry.GetValue("HKEY_CLASSES_ROOT\swffile\shell\name", "", Nothing))
         Assert.Equal("""" & Application.StartupPath & "\小米Flash播放器.exe"" ""%1""", Registry.GetValue("HKEY_CLASSES_ROOT\swffile\shell\name\command", "", Nothing))
+    End Sub
+
+    <Fact>
+    Public Sub MainShowsForm1ToAUserWhoMayNotRegister()
+        Registry.ClassesRoot.DeleteSubKeyTree(".swf", False)
+        Registry.ClassesRoot.DeleteSubKeyTree("swffile", False)
+        Dim shown As Boolean = False
+        WhileShown(Sub()
+                       shown = True
+                       Application.OpenForms.OfType(Of Form1).Single().Close()
+                   End Sub)
+        Call New Form1().Dispose() ' loads Form1's assemblies while still root, as nobody may not read their copies
+        seteuid(65534) ' nobody, who may not write Mono's machine-wide registry
+        Try
+            Module1.main()
+        Finally
+            seteuid(0)
+        End Try
+        Assert.True(shown)
     End Sub
 
     <Fact>
