@@ -99,12 +99,11 @@ Public Class PlayerTests
             Assert.True(form.AxShockwaveFlash1.Loop)
             Dim wrapped As Boolean = False
             Dim last As Integer = 0
-            Dim clock As Stopwatch = Stopwatch.StartNew()
-            While clock.ElapsedMilliseconds < 500
-                Application.DoEvents()
+            For sample As Integer = 1 To 50
+                Pump(10)
                 wrapped = wrapped OrElse form.AxShockwaveFlash1.CurrentFrame() < last
                 last = form.AxShockwaveFlash1.CurrentFrame()
-            End While
+            Next
             Assert.True(wrapped)
             form.循环RToolStripMenuItem.PerformClick()
             Assert.False(form.循环RToolStripMenuItem.Checked)
