@@ -33,7 +33,7 @@ Namespace AxShockwaveFlashObjects
                             header.ReadBytes((5 + 4 * nbits + 7) \ 8 - 1)
                             Dim rate As Double = header.ReadUInt16() / 256
                             frames = header.ReadUInt16()
-                            clock.Interval = Math.Max(1, CInt(1000 / Math.Max(rate, 1)))
+                            clock.Interval = CInt(1000 / Math.Max(rate, 1))
                         End If
                     End Using
                 Catch ex As IOException
