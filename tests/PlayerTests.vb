@@ -1,4 +1,4 @@
-' Jobs 2, 3 and 5 to 12: Form1's menus and timer driving the player, on movies that the tests write.
+' Form1's menus and timer driving the player, on movies that the tests write.
 Public Class PlayerTests
 
     <Fact>

@@ -1,6 +1,6 @@
 Imports Microsoft.Win32
 
-' Jobs 1 and 4: Module1.main registers .swf, shows Form1, and 退出 ends it.
+' Module1.main registers .swf, shows Form1, and 退出 ends it.
 Public Class StartTests
     Private Declare Function seteuid Lib "libc" (uid As Integer) As Integer
 
